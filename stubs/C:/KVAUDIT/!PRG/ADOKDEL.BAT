@@ -1,0 +1,1 @@
+../../../taskkill.exe
