@@ -91,4 +91,95 @@ Public Class MenuTests
             Assert.True(Menu.IsDisposed, Modules(i, 0))
         Next
     End Sub
+
+    <Fact>
+    Public Sub ModuleIsStartedAsExeThenMdbAccdeMdeElseReportedMissing()
+        Dim Audit As String = Path.Combine(Prg, "obvoLix_AUDIT")
+        File.Copy(Path.Combine(Install, "taskkill.exe"), Audit & ".exe")
+        File.WriteAllText(Audit & ".ACCDE", "")
+        File.WriteAllText(Audit & ".MDE", "")
+        For Each Started As String In {"obvoLix_AUDIT.exe", "obvoLix.BAT obvoLix_AUDIT.MDB", "obvoLix.BAT obvoLix_AUDIT.ACCDE", "obvoLix.BAT obvoLix_AUDIT.MDE"}
+            Dim Menu As aDOKdokuk = ShowMenu()
+            Click(Menu, "A_DOK_AUDIT")
+            Assert.Equal({Prg & "/" & Started}, LogLines(1))
+            Assert.True(Menu.IsDisposed)
+            File.Delete(Path.Combine(Prg, Started.Split(" "c).Last()))
+        Next
+
+        Dim Missing As aDOKdokuk = ShowMenu()
+        Dim Shown As String = Nothing
+        Using Closer As New Timer()
+            Closer.Interval = 200
+            AddHandler Closer.Tick, Sub()
+                                        Dim Box As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+                                        Shown = CStr(Box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Box))
+                                        Box.Close()
+                                    End Sub
+            Closer.Start()
+            Click(Missing, "A_DOK_AUDIT")
+        End Using
+        Assert.Equal("Nincs telepítve az alkalmazás!", Shown)
+        Assert.Empty(LogLines(1))
+        Assert.False(Missing.IsDisposed)
+        Missing.Close()
+    End Sub
+
+    <Fact>
+    Public Sub BefejezesStartsAdokdelAndTaskkillAndExits()
+        Dim Menu As aDOKdokuk = ShowMenu()
+        Click(Menu, "Befejezés")
+        Dim Lines As String() = LogLines(2)
+        Array.Sort(Lines)
+        Assert.Equal({Prg & "/ADOKDEL.BAT", Install & "/taskkill.exe /F /IM msaccess.exe"}, Lines)
+        Assert.True(Menu.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub AuditXmlCheckHandsCheckauditXmlToTheBatchFileAndExits()
+        Dim Menu As aDOKdokuk = ShowMenu()
+        Click(Menu, "Button1")
+        Assert.Equal({Prg & "/obvoLix.BAT checkauditXML.exe"}, LogLines(1))
+        Assert.True(Menu.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub ExcelExportMinimisesAndStartsTheConverter()
+        Dim Menu As aDOKdokuk = ShowMenu()
+        Click(Menu, "Button2")
+        Assert.Equal({Install & "/c:/KVAUDIT/!PRG/XMLConverter.exe"}, LogLines(1))
+        Assert.Equal(FormWindowState.Minimized, Menu.WindowState)
+        Menu.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TrueCryptStartsAndExitsButWithoutItFileNotFoundKeepsTheMenu()
+        Dim Menu As aDOKdokuk = ShowMenu()
+        Click(Menu, "TrueCryptStart")
+        Assert.Equal({Prg & "/TrueCrypt/TrueCrypt.exe"}, LogLines(1))
+        Assert.True(Menu.IsDisposed)
+
+        File.Delete(Path.Combine(Prg, "TrueCrypt", "TrueCrypt.exe"))
+        Dim Missing As aDOKdokuk = ShowMenu()
+        Assert.Throws(Of FileNotFoundException)(Sub() Click(Missing, "TrueCryptStart"))
+        Assert.False(Missing.IsDisposed)
+        Missing.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HelpMinimisesAndOpensTheHelpFile()
+        Dim Menu As aDOKdokuk = ShowMenu()
+        Click(Menu, "Help")
+        Assert.Equal({Install & "/c:/KVAUDIT/!HELP/hh.exe c:/KVAUDIT/!HELP/AUDIT_programok.chm"}, LogLines(1))
+        Assert.Equal(FormWindowState.Minimized, Menu.WindowState)
+        Menu.Close()
+    End Sub
+
+    <Fact>
+    Public Sub NewsMinimisesAndOpensTheVendorsPage()
+        Dim Menu As aDOKdokuk = ShowMenu()
+        Click(Menu, "Ujak")
+        Assert.Equal({Install & "/http://vendor.example/index.html"}, LogLines(1))
+        Assert.Equal(FormWindowState.Minimized, Menu.WindowState)
+        Menu.Close()
+    End Sub
 End Class
