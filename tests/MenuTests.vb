@@ -22,6 +22,9 @@ Public Class MenuTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        For Each Open As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            Open.Close()
+        Next
         Environment.CurrentDirectory = OldDirectory
         Process.Start("rm", "-rf """ & Install & """ """ & Log & """").WaitForExit()
     End Sub
@@ -37,13 +40,28 @@ Public Class MenuTests
         Return Lines
     End Function
 
-    ''' <summary>Shows the menu, waits for the taskkill of its Load handler and empties the log.</summary>
+    ''' <summary>The text of the message box that a click opened.</summary>
+    Private Shown As String
+
+    ''' <summary>
+    ''' Shows the menu, waits for the taskkill of its Load handler and empties the log. A timer closes
+    ''' any message box that a click opens, so that a test never waits for one.
+    ''' </summary>
     Private Function ShowMenu() As aDOKdokuk
         Dim Menu As New aDOKdokuk()
         File.WriteAllText(Log, "")
         Menu.Show()
         Assert.EndsWith("taskkill.exe /F /IM msaccess.exe", LogLines(1)(0))
         File.WriteAllText(Log, "")
+        Dim Closer As New Timer() With {.Interval = 200}
+        AddHandler Closer.Tick, Sub()
+                                    Dim Box As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+                                    If TypeOf Box Is aDOKdokuk Then Return
+                                    Shown = CStr(Box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Box))
+                                    Box.Close()
+                                End Sub
+        AddHandler Menu.Disposed, Sub() Closer.Dispose()
+        Closer.Start()
         Return Menu
     End Function
 
@@ -107,21 +125,10 @@ Public Class MenuTests
         Next
 
         Dim Missing As aDOKdokuk = ShowMenu()
-        Dim Shown As String = Nothing
-        Using Closer As New Timer()
-            Closer.Interval = 200
-            AddHandler Closer.Tick, Sub()
-                                        Dim Box As Form = Application.OpenForms(Application.OpenForms.Count - 1)
-                                        Shown = CStr(Box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Box))
-                                        Box.Close()
-                                    End Sub
-            Closer.Start()
-            Click(Missing, "A_DOK_AUDIT")
-        End Using
+        Click(Missing, "A_DOK_AUDIT")
         Assert.Equal("Nincs telepítve az alkalmazás!", Shown)
         Assert.Empty(LogLines(1))
         Assert.False(Missing.IsDisposed)
-        Missing.Close()
     End Sub
 
     <Fact>
@@ -142,13 +149,15 @@ Public Class MenuTests
         Assert.True(Menu.IsDisposed)
     End Sub
 
-    <Fact>
-    Public Sub ExcelExportMinimisesAndStartsTheConverter()
+    <Theory>
+    <InlineData("Button2", "/c:/KVAUDIT/!PRG/XMLConverter.exe")>
+    <InlineData("Help", "/c:/KVAUDIT/!HELP/hh.exe c:/KVAUDIT/!HELP/AUDIT_programok.chm")>
+    <InlineData("Ujak", "/http://vendor.example/index.html")>
+    Public Sub ExcelExportHelpAndNewsMinimiseTheMenuAndStartTheirProgram(ByVal Name As String, ByVal Started As String)
         Dim Menu As aDOKdokuk = ShowMenu()
-        Click(Menu, "Button2")
-        Assert.Equal({Install & "/c:/KVAUDIT/!PRG/XMLConverter.exe"}, LogLines(1))
+        Click(Menu, Name)
+        Assert.Equal({Install & Started}, LogLines(1))
         Assert.Equal(FormWindowState.Minimized, Menu.WindowState)
-        Menu.Close()
     End Sub
 
     <Fact>
@@ -162,24 +171,5 @@ Public Class MenuTests
         Dim Missing As aDOKdokuk = ShowMenu()
         Assert.Throws(Of FileNotFoundException)(Sub() Click(Missing, "TrueCryptStart"))
         Assert.False(Missing.IsDisposed)
-        Missing.Close()
-    End Sub
-
-    <Fact>
-    Public Sub HelpMinimisesAndOpensTheHelpFile()
-        Dim Menu As aDOKdokuk = ShowMenu()
-        Click(Menu, "Help")
-        Assert.Equal({Install & "/c:/KVAUDIT/!HELP/hh.exe c:/KVAUDIT/!HELP/AUDIT_programok.chm"}, LogLines(1))
-        Assert.Equal(FormWindowState.Minimized, Menu.WindowState)
-        Menu.Close()
-    End Sub
-
-    <Fact>
-    Public Sub NewsMinimisesAndOpensTheVendorsPage()
-        Dim Menu As aDOKdokuk = ShowMenu()
-        Click(Menu, "Ujak")
-        Assert.Equal({Install & "/http://vendor.example/index.html"}, LogLines(1))
-        Assert.Equal(FormWindowState.Minimized, Menu.WindowState)
-        Menu.Close()
     End Sub
 End Class
