@@ -1,7 +1,3 @@
-Imports System.Diagnostics
-Imports System.IO
-Imports System.Reflection
-
 ''' <summary>
 ''' Each test runs in its own copy of the stand-in install in stubs/, as the working directory, and
 ''' reads back the lines that the stand-in programs write to KVAUDIT_LOG.
