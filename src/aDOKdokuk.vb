@@ -184,7 +184,7 @@ Public Class aDOKdokuk
         Dim Holvan As String
         Dim Holvan2 As String
         Holvan2 = "c:\KVAUDIT\obvoLixDokuk.mde"
-        Holvan = "start /b " & Holvan2 & " /runtime"
+        Holvan = "cmd.exe /c start /b " & Holvan2 & " /runtime"
         Shell("taskkill.exe /F /IM msaccess.exe", AppWinStyle.MinimizedFocus)
         Shell(Holvan, AppWinStyle.NormalFocus)
         Application.Exit()

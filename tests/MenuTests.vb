@@ -145,6 +145,17 @@ Public Class MenuTests
         Assert.True(Menu.IsDisposed)
     End Sub
 
+    <Fact>
+    Public Sub DocumentsButtonEndsAccessAndHasTheInterpreterStartTheDatabase()
+        Dim Menu As aDOKdokuk = ShowMenu()
+        Menu.Controls("obvoLix_Dokuk").Visible = True
+        Click(Menu, "obvoLix_Dokuk")
+        Dim Lines As String() = LogLines(2)
+        Array.Sort(Lines)
+        Assert.Equal({Install & "/cmd.exe /c start /b c:/KVAUDIT/obvoLixDokuk.mde /runtime", Install & "/taskkill.exe /F /IM msaccess.exe"}, Lines)
+        Assert.True(Menu.IsDisposed)
+    End Sub
+
     <Theory>
     <InlineData("Button2", "/c:/KVAUDIT/!PRG/XMLConverter.exe")>
     <InlineData("Help", "/c:/KVAUDIT/!HELP/hh.exe c:/KVAUDIT/!HELP/AUDIT_programok.chm")>
