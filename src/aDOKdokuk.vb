@@ -14,7 +14,7 @@ Public Class aDOKdokuk
         ' doesn't. Any match passes the length test; "obvoLix_XML.exe" is 15 characters.
         Holvan = Dir(tStr)
         If Len(Holvan) > 4 Then
-            Shell(tStr, 1)
+            Shell(tStr, AppWinStyle.NormalFocus)
             Application.Exit()
             Exit Sub
         End If
